@@ -320,7 +320,7 @@ Partial Public Class frmMain
         StartMinimizedToolStripMenuItem.Enabled = (StartupStation <> "")
     End Sub
 
-    Private Sub MinimizeToTrayToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MinimizeToTrayToolStripMenuItem.Click, StartMinimizedToolStripMenuItem.Click
+    Private Sub PreferenceToggle_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MinimizeToTrayToolStripMenuItem.Click, StartMinimizedToolStripMenuItem.Click
         Dim item = CType(sender, ToolStripMenuItem)
         item.Checked = Not item.Checked
         TrayIcon = CStr(MinimizeToTrayToolStripMenuItem.Checked)

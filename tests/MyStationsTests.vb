@@ -1,9 +1,4 @@
 Public Class MyStationsTests
-    Private Shared Sub Add(ByVal f As frmMain, ByVal address As String)
-        f.txtMyStation.Text = address
-        f.cmdAdd.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub AddListsEachAddressAndRefusesAnEmptyBox()
         Dim f = Fresh()

@@ -24,8 +24,7 @@ Public Class PreferencesTests
     <Fact>
     Public Sub MyStationNeedsASelectedEntry()
         Dim f = Fresh()
-        f.txtMyStation.Text = "http://mine/"
-        f.cmdAdd.PerformClick()
+        Add(f, "http://mine/")
         f.lstMyStations.SelectedIndex = -1
         Assert.Equal(1, BoxesClosed(Sub() f.CustomStation.PerformClick()))
         Assert.True(f.mnuPreferencesStartupStationDisabled.Checked)
@@ -39,11 +38,8 @@ Public Class PreferencesTests
     <Fact>
     Public Sub RightClickSetsThatEntryAsTheStartupStation()
         Dim f = Fresh()
-        For Each address In {"http://one/", "http://two/"}
-            f.txtMyStation.Text = address
-            f.cmdAdd.PerformClick()
-        Next
-        f.SaveMyStationsToolStripMenuItem.PerformClick()
+        Add(f, "http://one/")
+        Add(f, "http://two/")
         Dim at = f.lstMyStations.GetItemRectangle(1).Location + New Drawing.Size(2, 2)
         GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
             Invoke(f.lstMyStations, {New MouseEventArgs(MouseButtons.Right, 1, at.X, at.Y, 0)})

@@ -17,6 +17,12 @@ Module Ui
         Return f
     End Function
 
+    ''' <summary>Types an address into the My Stations box and clicks Add Station.</summary>
+    Sub Add(ByVal f As frmMain, ByVal address As String)
+        f.txtMyStation.Text = address
+        f.cmdAdd.PerformClick()
+    End Sub
+
     ''' <summary>Runs action, closes each message box it shows, and returns how many it closed.</summary>
     Function BoxesClosed(ByVal action As Action) As Integer
         Dim closed = 0

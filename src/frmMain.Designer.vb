@@ -349,7 +349,6 @@ Partial Class frmMain
         '
         'cmdGalaxy
         '
-        Me.cmdGalaxy.ContextMenuStrip = Me.ContextMenuStrip1
         Me.cmdGalaxy.Location = New System.Drawing.Point(180, 62)
         Me.cmdGalaxy.Name = "cmdGalaxy"
         Me.cmdGalaxy.Size = New System.Drawing.Size(81, 37)

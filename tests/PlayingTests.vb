@@ -4,6 +4,7 @@ Public Class PlayingTests
         Dim f = Fresh()
         Assert.True(f.Visible)
         Assert.Equal(25, f.GroupBox1.Controls.OfType(Of Button)().Count())
+        Assert.All(f.GroupBox1.Controls.OfType(Of Button)(), Sub(b) Assert.Null(b.ContextMenuStrip))
         f.Close()
     End Sub
 

@@ -7,7 +7,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Chr(34) is the double-quote character, kept here for building text that must contain quotes.
     ''' </summary>
-    Dim letter As Char = Chr(34)
+    Dim quote As Char = Chr(34)
     Dim StartupStation As String
     ''' <summary>
     ''' Exp and Changes start at zero for each new form instance and are not kept between runs by
@@ -219,12 +219,12 @@ Partial Public Class frmMain
 
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AboutToolStripMenuItem.Click
         MsgBox("Greek Radio" & vbCrLf & vbCrLf & "Listen to Greek radio stations 24/7, and to the stations you add to " &
-               letter & "My Stations" & letter & ".", MsgBoxStyle.Information, "About Greek Radio")
+               quote & "My Stations" & quote & ".", MsgBoxStyle.Information, "About Greek Radio")
     End Sub
 
     Private Sub cmdAdd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdAdd.Click
         If txtMyStation.Text.Trim() = "" Then
-            MsgBox("Type the address of a station in the box, then click " & letter & "Add Station" & letter & ".", MsgBoxStyle.Exclamation)
+            MsgBox("Type the address of a station in the box, then click " & quote & "Add Station" & quote & ".", MsgBoxStyle.Exclamation)
         Else
             lstMyStations.Items.Add(txtMyStation.Text.Trim())
             ListChanged()
@@ -294,7 +294,7 @@ Partial Public Class frmMain
 
     Private Sub CustomStation_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CustomStation.Click, SetItAsStartupStationToolStripMenuItem.Click
         If lstMyStations.SelectedIndex < 0 Then
-            MsgBox("Select a station in " & letter & "My Stations" & letter & " first.", MsgBoxStyle.Exclamation)
+            MsgBox("Select a station in " & quote & "My Stations" & quote & " first.", MsgBoxStyle.Exclamation)
         Else
             SetStartupStation(CStr(lstMyStations.SelectedItem))
         End If

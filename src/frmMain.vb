@@ -5,9 +5,9 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Chr(34) is the double-quote character, kept here for building text that must contain quotes.
+    ''' The double-quote character, for building text that must contain quotes.
     ''' </summary>
-    Dim quote As Char = Chr(34)
+    Dim quote As Char = ControlChars.Quote
     Dim StartupStation As String
     ''' <summary>
     ''' Exp and Changes start at zero for each new form instance and are not kept between runs by
